@@ -1,4 +1,4 @@
-Public Class Class1
+Public Class Subscriptions
 
     Protected dstSubscriptions As DataSet    ' Voor een verzameling gegevens
     Protected adpSubscriptions As OleDb.OleDbDataAdapter  ' Om de database uit te vragen; SELECT statement.
@@ -61,6 +61,37 @@ Public Class Class1
 
     Public Sub setWachtwoorden(ByVal wachtwoorden As System.Windows.Forms.ComboBox)
         setItems(wachtwoorden, "Wachtwoorden")
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the texts of tabel by items, one row each; empty items are left out.
+    ''' </summary>
+    Public Sub saveItems(ByVal tabel As String, ByVal kolom As String, ByVal items() As String)
+        Dim SqlConn As New OleDb.OleDbConnection(strConn)
+        Try
+            SqlConn.Open()
+            Dim SqlCmd As New OleDb.OleDbCommand("delete from " & tabel, SqlConn)
+            SqlCmd.ExecuteNonQuery()
+            For Each item As String In items
+                If item.Trim() <> "" Then
+                    SqlCmd = New OleDb.OleDbCommand("insert into " & tabel & " (" & kolom & ") values (?)", SqlConn)
+                    SqlCmd.Parameters.AddWithValue("@" & kolom, item.Trim())
+                    SqlCmd.ExecuteNonQuery()
+                End If
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Fout")
+        Finally
+            SqlConn.Close()
+        End Try
+    End Sub
+
+    Public Sub saveNamen(ByVal namen() As String)
+        saveItems("Gebruikersnamen", "Gebruikersnaam", namen)
+    End Sub
+
+    Public Sub saveWachtwoorden(ByVal wachtwoorden() As String)
+        saveItems("Wachtwoorden", "Wachtwoord", wachtwoorden)
     End Sub
 
     Public Function getSubscriptions(ByVal cat As Integer) As Boolean
