@@ -451,7 +451,6 @@ Partial Class frmMain
         Me.mnuOverzicht.Index = 1
         Me.mnuOverzicht.Shortcut = System.Windows.Forms.Shortcut.F6
         Me.mnuOverzicht.Text = "&Overzicht"
-        Me.mnuOverzicht.Visible = False
         '
         'MenuItem4
         '

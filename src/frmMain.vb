@@ -240,6 +240,11 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuOverzicht_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOverzicht.Click
+        With New frmOverzicht()
+            .ShowDialog(Me)
+            .Dispose()
+        End With
+        getSubscriptionsNew()
     End Sub
 
     ''' <summary>
