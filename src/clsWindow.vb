@@ -27,11 +27,7 @@ Public Class clsWindow
         SaveSetting(mProgName, mRegSection, "winX", winLocation.X)
         SaveSetting(mProgName, mRegSection, "winY", winLocation.Y)
         SaveSetting(mProgName, mRegSection, "winW", winSize.Width)
-        Dim h As Integer = winSize.Height
-        If mRegSection = "mainWindow" Then
-            h -= 20
-        End If
-        SaveSetting(mProgName, mRegSection, "winH", h - 20)
+        SaveSetting(mProgName, mRegSection, "winH", winSize.Height)
     End Sub
 
     Public Sub saveWindow(ByVal winLocation As System.Drawing.Point)

@@ -85,11 +85,10 @@ Public Class frmMain
     Private myName As String = "mainWindow"
 
     ''' <summary>
-    ''' The designer sets StartPosition to Manual, so the location restored here is kept.
+    ''' The window itself is restored on Load (getWindow), after the form's autoscaling.
     ''' </summary>
     Private Sub init()
         objWindow = New clsWindow(progName, myName)
-        getWindow()
     End Sub
 
     Private Sub saveWindow()
@@ -492,6 +491,9 @@ Public Class frmMain
     End Sub
 
     Private Sub frmSubscriptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The designer sets StartPosition to Manual, so the location restored here is kept. Restored
+        ' here, after the autoscaling of the form, the size is not scaled again.
+        getWindow()
         ' Loads all categories. A failed load aborts the form with a plain Exception.
         If Not objSubscr.getSubscriptions(-1) Then Throw New Exception
         fillList()
@@ -845,19 +847,20 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Reads the stored values only once DefaultUserText exists. The Boolean fields convert from
+    ''' Reads the stored values only once storeDefaults has run, which always writes HidePass with a
+    ''' value; on a first start the defaults stay. The Boolean fields convert from
     ''' the "True"/"False" strings written by storeDefaults. A value that does not convert raises,
     ''' and the catch skips the remaining keys, which keep their current values.
     ''' </summary>
     Private Sub getDefaults()
         Try
             'getting values from registry:
-            If GetSetting(progName, "Settings", "DefaultUserText") <> "" Then
+            If GetSetting(progName, "Settings", "HidePass") <> "" Then
                 strDefaultUserText = GetSetting(progName, "Settings", "DefaultUserText", "")
                 strDefaultPasswordText = GetSetting(progName, "Settings", "DefaultPasswordText", "")
                 strCulture = GetSetting(progName, "Settings", "Culture", "")
                 boolHidePass = GetSetting(progName, "Settings", "HidePass", "")
-                boolShowTooltips = GetSetting(progName, "Settings", "ShowToolTips", "")
+                boolShowTooltips = GetSetting(progName, "Settings", "ShowTooltips", "")
                 boolShowID = GetSetting(progName, "Settings", "ShowID", "")
                 quickEdit = GetSetting(progName, "Settings", "QuickEdit", "")
                 strDefaultEmailText = GetSetting(progName, "Settings", "DefaultEmailText", "")

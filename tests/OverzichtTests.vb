@@ -19,7 +19,7 @@ Public Class OverzichtTests
                                           overzicht.btnOK.PerformClick()
                                       End Sub)
             main.mnuOverzicht.PerformClick()
-            Assert.Equal(New String() {"Bankieren", "Krant", "Webwinkel"}, main.lstSubscriptions.Items.Cast(Of String)().ToArray())
+            Assert.Equal(New String() {"Bankieren", "Krant", "Webwinkel"}, ListedNames(main))
         End Using
         Assert.Equal(New String() {"Bank", "Krant"}, loaded)
         Assert.Equal("www.webwinkel.nl", Execute("select URL from subscrip where Naam = ?", "Webwinkel"))

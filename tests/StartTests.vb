@@ -6,7 +6,7 @@ Public Class StartTests
         AddRecord("Zoekmachine")
         AddRecord("bank")
         Using main As frmMain = OpenMain()
-            Assert.Equal(New String() {"bank", "Zoekmachine"}, main.lstSubscriptions.Items.Cast(Of String)().ToArray())
+            Assert.Equal(New String() {"bank", "Zoekmachine"}, ListedNames(main))
             Assert.Equal("2 items", main.items.Text)
         End Using
     End Sub
