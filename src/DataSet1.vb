@@ -1,5 +1,6 @@
 ''' <summary>
-''' The dataset of frmOverzicht: the table subscrip with the columns its adapter maps.
+''' The dataset of frmOverzicht: the table subscrip with the columns its adapter maps. The texts
+''' of a new row start empty, as in the rows that frmMain inserts.
 ''' </summary>
 Public Class DataSet1
     Inherits DataSet
@@ -13,12 +14,12 @@ Public Class DataSet1
                 .AutoIncrementStep = -1
             End With
             .PrimaryKey = New DataColumn() {.Columns("ID")}
-            .Columns.Add("Naam", GetType(String))
-            .Columns.Add("URL", GetType(String))
-            .Columns.Add("Gebruiker", GetType(String))
-            .Columns.Add("Wachtwoord", GetType(String))
+            .Columns.Add("Naam", GetType(String)).DefaultValue = ""
+            .Columns.Add("URL", GetType(String)).DefaultValue = ""
+            .Columns.Add("Gebruiker", GetType(String)).DefaultValue = ""
+            .Columns.Add("Wachtwoord", GetType(String)).DefaultValue = ""
             .Columns.Add("Ingangsdatum", GetType(Date))
-            .Columns.Add("Notes", GetType(String))
+            .Columns.Add("Notes", GetType(String)).DefaultValue = ""
             .Columns.Add("Categorie", GetType(Integer))
         End With
     End Sub

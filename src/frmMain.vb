@@ -85,7 +85,7 @@ Public Class frmMain
     Private myName As String = "mainWindow"
 
     ''' <summary>
-    ''' The window itself is restored on Load (getWindow), after the form's autoscaling.
+    ''' The window itself is restored once it is shown (getWindow), after the form's autoscaling.
     ''' </summary>
     Private Sub init()
         objWindow = New clsWindow(progName, myName)
@@ -490,10 +490,15 @@ Public Class frmMain
         lstSubscriptions.Select()
     End Sub
 
-    Private Sub frmSubscriptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The designer sets StartPosition to Manual, so the location restored here is kept. Restored
-        ' here, after the autoscaling of the form, the size is not scaled again.
+    ''' <summary>
+    ''' The designer sets StartPosition to Manual, so the location restored here is kept. Restored
+    ''' once the form is shown, the size is not scaled again, and the hidden edit controls follow it.
+    ''' </summary>
+    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         getWindow()
+    End Sub
+
+    Private Sub frmSubscriptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads all categories. A failed load aborts the form with a plain Exception.
         If Not objSubscr.getSubscriptions(-1) Then Throw New Exception
         fillList()

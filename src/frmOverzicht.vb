@@ -14,8 +14,9 @@ Public Class frmOverzicht
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Rows changed in the database since loading make Update throw before Dispose, so the form
-        ' stays open.
+        ' stays open. Under Mono the owner stays disabled unless DialogResult ends the dialog first.
         SqlDataAdapter1.Update(DataSet11)
+        Me.DialogResult = DialogResult.OK
         Me.Dispose()
     End Sub
 

@@ -19,10 +19,29 @@ Public Class OverzichtTests
                                           overzicht.btnOK.PerformClick()
                                       End Sub)
             main.mnuOverzicht.PerformClick()
+            Assert.True(main.Enabled)
             Assert.Equal(New String() {"Bankieren", "Krant", "Webwinkel"}, ListedNames(main))
         End Using
         Assert.Equal(New String() {"Bank", "Krant"}, loaded)
         Assert.Equal("www.webwinkel.nl", Execute("select URL from subscrip where Naam = ?", "Webwinkel"))
+    End Sub
+
+    <Fact>
+    Public Sub ARowAddedWithOnlyNameAndUrlCanBePicked()
+        NewDatabase()
+        Using main As frmMain = OpenMain()
+            WhenOpen(Of frmOverzicht)(Sub(overzicht)
+                                          Dim table As DataTable = overzicht.DataSet11.Tables("subscrip")
+                                          Dim row As DataRow = table.NewRow()
+                                          row("Naam") = "Webwinkel"
+                                          row("URL") = "www.webwinkel.nl"
+                                          table.Rows.Add(row)
+                                          overzicht.btnOK.PerformClick()
+                                      End Sub)
+            main.mnuOverzicht.PerformClick()
+            Pick(main, "Webwinkel")
+            Assert.Equal({"Webwinkel", "www.webwinkel.nl", ""}, {main.txtNaam.Text, main.txtURL.Text, main.txtGebruiker.Text})
+        End Using
     End Sub
 
     <Fact>

@@ -63,4 +63,23 @@ Public Class PreferencesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AfterARestartAtALargerSizeSaveAndCancelStayAtTheBottomRight()
+        NewDatabase()
+        AddRecord("Bank")
+        Dim gaps = Function(f As frmMain) {f.ClientSize.Width - f.btnSave.Right, f.ClientSize.Width - f.btnCancel.Right, f.ClientSize.Height - f.btnSave.Bottom}
+        Dim main As frmMain = OpenMain()
+        Pick(main, "Bank")
+        main.btnEdit.PerformClick()
+        Dim designed As Integer() = gaps(main)
+        main.btnCancel.PerformClick()
+        main.Size = New Size(600, 540)
+        main.btnEnd.PerformClick()
+        Using again As frmMain = OpenMain()
+            Assert.Equal(New Size(600, 540), again.Size)
+            again.btnEdit.PerformClick()
+            Assert.Equal(designed, gaps(again))
+        End Using
+    End Sub
+
 End Class
