@@ -32,9 +32,9 @@ Public Class Subscriptions
     End Property
 
     Public Sub setItems(ByVal itemcontainer As System.Windows.Forms.ComboBox, ByVal tabel As String)
+        Dim SqlConn As New System.Data.OleDb.OleDbConnection(strConn)
         Try
             Dim Sql As String = "select * from " & tabel
-            Dim SqlConn As New System.Data.OleDb.OleDbConnection(strConn)
             Dim SqlCmd As New System.Data.OleDb.OleDbCommand(Sql, SqlConn)
             Dim SqlReader As System.Data.OleDb.OleDbDataReader
 
@@ -50,8 +50,10 @@ Public Class Subscriptions
             End While
 
             SqlReader.Close()
-            SqlConn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Fout")
+        Finally
+            SqlConn.Close()
         End Try
     End Sub
 
@@ -198,7 +200,7 @@ Public Class Subscriptions
 
     Public Sub DeleteRecord(ByVal ID As Integer)
         Dim dbConnection As OleDb.OleDbConnection     '*** Database connection
-        Dim sqlCmd As OleDb.OleDbCommand             '*** SQL command class
+        Dim sqlCmd As OleDb.OleDbCommand = Nothing   '*** SQL command class
 
         dbConnection = New OleDb.OleDbConnection(strConn)
         Try
@@ -210,14 +212,15 @@ Public Class Subscriptions
                 'an error, the delete probably failed.
                 MsgBox("Verwijderen is niet gelukt. ID " & ID & " niet gevonden.", MsgBoxStyle.Critical, "Wis")
             End If
-            dbConnection.Close()                 'close the database connection.
-            sqlCmd.Dispose()
-            dbConnection.Dispose()
         Catch ex As OleDb.OleDbException
             'The query failed. Catch the sql error and display an error message.
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Fout")
         Catch e As Exception
             MsgBox(e.Message, MsgBoxStyle.Critical, "Algemene fout")
+        Finally
+            dbConnection.Close()                 'close the database connection.
+            If sqlCmd IsNot Nothing Then sqlCmd.Dispose()
+            dbConnection.Dispose()
         End Try
     End Sub
 
