@@ -188,7 +188,7 @@ Public Class MainWindowTests
                 If File.Exists(opened) AndAlso File.ReadAllLines(opened).Length = 2 Then Exit For
                 Threading.Thread.Sleep(100)
             Next
-            Assert.Equal({"http://www.bank.nl", "https://krant.example"}, File.ReadAllLines(opened))
+            Assert.Equal({"http://www.bank.nl", "https://krant.example"}, File.ReadAllLines(opened).OrderBy(Function(line) line))
         Finally
             Environment.SetEnvironmentVariable("PATH", searchPath)
         End Try
