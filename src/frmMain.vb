@@ -498,7 +498,7 @@ Public Class frmMain
         getWindow()
     End Sub
 
-    Private Sub frmSubscriptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads all categories. A failed load aborts the form with a plain Exception.
         If Not objSubscr.getSubscriptions(-1) Then Throw New Exception
         fillList()
