@@ -17,9 +17,9 @@ Public Class frmMain
     Private newRow As Integer
     Private editedIndex As Integer
     ''' <summary>
-    ''' -1 is the ALLES value, meaning no category filter.
+    ''' ALLES means no category filter.
     ''' </summary>
-    Private actCat As Integer = -1
+    Private actCat As Integer = ALLES
     ''' <summary>
     ''' ID to reselect after a reload. It is stored on exit and restored on start when
     ''' boolOnthoudRecord is set.
@@ -500,7 +500,7 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads all categories. A failed load aborts the form with a plain Exception.
-        If Not objSubscr.getSubscriptions(-1) Then Throw New Exception
+        If Not objSubscr.getSubscriptions(ALLES) Then Throw New Exception
         fillList()
         Me.isAddingNew = False
         newlyAddedName = ""
@@ -509,7 +509,7 @@ Public Class frmMain
         getCatAndId()
         ' mnuAlles is still checked from the designer here. getSubscriptionsNew tests the category
         ' items after mnuAlles, so the restored category wins.
-        If actCat > -1 Then
+        If actCat > ALLES Then
             ' Lijst selectie
             Select Case actCat
                 Case DEV
