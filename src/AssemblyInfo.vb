@@ -12,7 +12,7 @@ Public ReadOnly Property AsmName() As String
    
    Get
 
-     AsmName = myType.Assembly.GetName().Name.ToString()
+     AsmName = myType.Assembly.GetName().Name
    
    End Get
 
@@ -22,7 +22,7 @@ Public ReadOnly Property AsmFQName() As String
 
     Get
 
-        AsmFQName = myType.Assembly.GetName().FullName.ToString()
+        AsmFQName = myType.Assembly.GetName().FullName
 
     End Get
 

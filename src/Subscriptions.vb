@@ -98,9 +98,6 @@ Public Class Subscriptions
 
     Public Function getSubscriptions(ByVal cat As Integer) As Boolean
         getSubscriptions = True
-        Dim dbConnection As OleDb.OleDbConnection
-
-        dbConnection = New OleDb.OleDbConnection(strConn)
         Dim Sql As String = "Select * from subscrip"
         If cat > -1 Then
             Sql &= " where categorie=" & cat
@@ -128,7 +125,6 @@ Public Class Subscriptions
         Dim SQL As String
         Dim dbConnection As OleDb.OleDbConnection = _
                   New OleDb.OleDbConnection(strConn)
-        Dim datDatum As Date = Today
         strURL = stripHTTP(strURL)
         With r
             .BeginEdit()

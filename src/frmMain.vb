@@ -989,10 +989,8 @@ Public Class frmMain
     End Sub
 
     Private Sub txtFind_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFind.KeyDown
-        Dim sKeycode As String
-        sKeycode = e.KeyCode.ToString()
-        Select Case sKeycode
-            Case "F3"
+        Select Case e.KeyCode
+            Case Keys.F3
                 endIncrementalSearch()
                 ' naar lijst box gaan:
                 Me.lstSubscriptions.Focus()
